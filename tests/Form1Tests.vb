@@ -1,0 +1,80 @@
+' Drives Form1 as My.Application shows it. Under the test host, Application.StartupPath is the
+' test output folder: the save tests lay the add-on's files out there and remove them afterwards.
+Public Class Form1Tests
+    Implements IDisposable
+
+    Private ReadOnly Window As New Form1()
+
+    Public Sub New()
+        Window.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Window.Close()
+        For Each Folder In {"Textures", "Kennzeichen"}
+            If Directory.Exists(Path.Combine(Application.StartupPath, Folder)) Then Directory.Delete(Path.Combine(Application.StartupPath, Folder), True)
+        Next
+    End Sub
+
+    Private Function Find(Of T As Control)(Name As String) As T
+        Return CType(Window.Controls(Name), T)
+    End Function
+
+    Private Function PreviewColour() As Integer
+        Return CType(Find(Of PictureBox)("PictureBox2").Image, Bitmap).GetPixel(0, 0).ToArgb()
+    End Function
+
+    Private Sub Lay(File As String, Text As String)
+        Dim Target = Path.Combine(Application.StartupPath, File)
+        Directory.CreateDirectory(Path.GetDirectoryName(Target))
+        IO.File.WriteAllText(Target, Text)
+    End Sub
+
+    ' Clicks "Design Speichern" and closes the message box it opens from a timer; returns how many
+    ' windows beside Form1 were closed.
+    Private Function Save() As Integer
+        Dim Closed = 0
+        Using Closer As New Timer With {.Interval = 200}
+            AddHandler Closer.Tick, Sub()
+                                        For Each Open In Application.OpenForms.Cast(Of Form)().Where(Function(F) F IsNot Window).ToList()
+                                            Open.Close()
+                                            Closed += 1
+                                        Next
+                                    End Sub
+            Closer.Start()
+            Find(Of Button)("Button1").PerformClick()
+        End Using
+        Return Closed
+    End Function
+
+    <Fact>
+    Public Sub StartListsTheDesignsAndShowsOriginal()
+        Dim List = Find(Of ListBox)("ListBox1")
+        Assert.Equal({"Original", "Wunsch Volvo2", "FBI Gelb", "FBI Weiß", "FBI NYC", "FBI Nevada", "FBI Hawaii"}, List.Items.Cast(Of String)())
+        Assert.Equal("Original", List.Text)
+        Assert.Equal(Color.White.ToArgb(), PreviewColour())
+    End Sub
+
+    <Fact>
+    Public Sub PickingADesignShowsItsPreview()
+        Find(Of ListBox)("ListBox1").Text = "FBI Nevada"
+        Assert.Equal(Color.FromArgb(0, 160, 0).ToArgb(), PreviewColour())
+    End Sub
+
+    <Fact>
+    Public Sub SaveCopiesThePickedDesignOverTheTexture()
+        Lay("Textures/Kennzeichen.ptx", "old")
+        Lay("Kennzeichen/FBIweiß.ptx", "white")
+        Find(Of ListBox)("ListBox1").Text = "FBI Weiß"
+        Assert.Equal(1, Save())
+        Assert.Equal("white", File.ReadAllText(Path.Combine(Application.StartupPath, "Textures/Kennzeichen.ptx")))
+    End Sub
+
+    <Fact>
+    Public Sub SaveWithoutTheTextureShowsTheErrorAndCopiesNothing()
+        Lay("Kennzeichen/FBIweiß.ptx", "white")
+        Find(Of ListBox)("ListBox1").Text = "FBI Weiß"
+        Assert.Equal(1, Save())
+        Assert.False(File.Exists(Path.Combine(Application.StartupPath, "Textures/Kennzeichen.ptx")))
+    End Sub
+End Class
