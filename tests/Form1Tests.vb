@@ -12,9 +12,14 @@ Public Class Form1Tests
     Public Sub Dispose() Implements IDisposable.Dispose
         Window.Close()
         For Each Folder In {"Textures", "Kennzeichen"}
-            If Directory.Exists(Path.Combine(Application.StartupPath, Folder)) Then Directory.Delete(Path.Combine(Application.StartupPath, Folder), True)
+            If Directory.Exists(Beside(Folder)) Then Directory.Delete(Beside(Folder), True)
         Next
     End Sub
+
+    ' The path of a file or folder in the program's own folder, where Button1_Click looks.
+    Private Shared Function Beside(File As String) As String
+        Return Path.Combine(Application.StartupPath, File)
+    End Function
 
     Private Function Find(Of T As Control)(Name As String) As T
         Return CType(Window.Controls(Name), T)
@@ -25,7 +30,7 @@ Public Class Form1Tests
     End Function
 
     Private Sub Lay(File As String, Text As String)
-        Dim Target = Path.Combine(Application.StartupPath, File)
+        Dim Target = Beside(File)
         Directory.CreateDirectory(Path.GetDirectoryName(Target))
         IO.File.WriteAllText(Target, Text)
     End Sub
@@ -67,7 +72,7 @@ Public Class Form1Tests
         Lay("Kennzeichen/FBIweiß.ptx", "white")
         Find(Of ListBox)("ListBox1").Text = "FBI Weiß"
         Assert.Equal(1, Save())
-        Assert.Equal("white", File.ReadAllText(Path.Combine(Application.StartupPath, "Textures/Kennzeichen.ptx")))
+        Assert.Equal("white", File.ReadAllText(Beside("Textures/Kennzeichen.ptx")))
     End Sub
 
     <Fact>
@@ -75,6 +80,6 @@ Public Class Form1Tests
         Lay("Kennzeichen/FBIweiß.ptx", "white")
         Find(Of ListBox)("ListBox1").Text = "FBI Weiß"
         Assert.Equal(1, Save())
-        Assert.False(File.Exists(Path.Combine(Application.StartupPath, "Textures/Kennzeichen.ptx")))
+        Assert.False(File.Exists(Beside("Textures/Kennzeichen.ptx")))
     End Sub
 End Class
