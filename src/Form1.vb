@@ -11,47 +11,54 @@ Public Class Form1
             Dim Quellpfad As String = Application.StartupPath
             If ListBox1.Text = "Original" Then
 
-                ' The delete comes first because CopyFile without an overwrite flag throws if the
-                ' target exists. DeleteFile also throws if Kennzeichen.ptx is absent, which ends
-                ' in the error message.
+                ' The design is read before the texture is deleted, so that a missing or unreadable
+                ' design leaves the texture in place. DeleteFile throws if Kennzeichen.ptx is
+                ' absent, which ends in the error message.
+                Dim Design As Byte() = My.Computer.FileSystem.ReadAllBytes(Quellpfad & "\Kennzeichen\Original.ptx")
                 My.Computer.FileSystem.DeleteFile(Quellpfad & "\Textures\Kennzeichen.ptx")
-                My.Computer.FileSystem.CopyFile(Quellpfad & "\Kennzeichen\Original.ptx", Quellpfad & "\Textures\Kennzeichen.ptx")
+                My.Computer.FileSystem.WriteAllBytes(Quellpfad & "\Textures\Kennzeichen.ptx", Design, False)
                 MsgBox("Design wurde geändert", vbInformation)
 
             ElseIf ListBox1.Text = "Wunsch Volvo2" Then
 
+                Dim Design As Byte() = My.Computer.FileSystem.ReadAllBytes(Quellpfad & "\Kennzeichen\KW1.ptx")
                 My.Computer.FileSystem.DeleteFile(Quellpfad & "\Textures\Kennzeichen.ptx")
-                My.Computer.FileSystem.CopyFile(Quellpfad & "\Kennzeichen\KW1.ptx", Quellpfad & "\Textures\Kennzeichen.ptx")
+                My.Computer.FileSystem.WriteAllBytes(Quellpfad & "\Textures\Kennzeichen.ptx", Design, False)
                 MsgBox("Design wurde geändert", vbInformation)
 
             ElseIf ListBox1.Text = "FBI NYC" Then
 
+                Dim Design As Byte() = My.Computer.FileSystem.ReadAllBytes(Quellpfad & "\Kennzeichen\FBINYC.ptx")
                 My.Computer.FileSystem.DeleteFile(Quellpfad & "\Textures\Kennzeichen.ptx")
-                My.Computer.FileSystem.CopyFile(Quellpfad & "\Kennzeichen\FBINYC.ptx", Quellpfad & "\Textures\Kennzeichen.ptx")
+                My.Computer.FileSystem.WriteAllBytes(Quellpfad & "\Textures\Kennzeichen.ptx", Design, False)
                 MsgBox("Design wurde geändert", vbInformation)
 
             ElseIf ListBox1.Text = "FBI Gelb" Then
 
+                Dim Design As Byte() = My.Computer.FileSystem.ReadAllBytes(Quellpfad & "\Kennzeichen\FBIgelb.ptx")
                 My.Computer.FileSystem.DeleteFile(Quellpfad & "\Textures\Kennzeichen.ptx")
-                My.Computer.FileSystem.CopyFile(Quellpfad & "\Kennzeichen\FBIgelb.ptx", Quellpfad & "\Textures\Kennzeichen.ptx")
+                My.Computer.FileSystem.WriteAllBytes(Quellpfad & "\Textures\Kennzeichen.ptx", Design, False)
                 MsgBox("Design wurde geändert", vbInformation)
 
             ElseIf ListBox1.Text = "FBI Weiß" Then
 
+                Dim Design As Byte() = My.Computer.FileSystem.ReadAllBytes(Quellpfad & "\Kennzeichen\FBIweiß.ptx")
                 My.Computer.FileSystem.DeleteFile(Quellpfad & "\Textures\Kennzeichen.ptx")
-                My.Computer.FileSystem.CopyFile(Quellpfad & "\Kennzeichen\FBIweiß.ptx", Quellpfad & "\Textures\Kennzeichen.ptx")
+                My.Computer.FileSystem.WriteAllBytes(Quellpfad & "\Textures\Kennzeichen.ptx", Design, False)
                 MsgBox("Design wurde geändert", vbInformation)
 
             ElseIf ListBox1.Text = "FBI Nevada" Then
 
+                Dim Design As Byte() = My.Computer.FileSystem.ReadAllBytes(Quellpfad & "\Kennzeichen\FBInevada.ptx")
                 My.Computer.FileSystem.DeleteFile(Quellpfad & "\Textures\Kennzeichen.ptx")
-                My.Computer.FileSystem.CopyFile(Quellpfad & "\Kennzeichen\FBInevada.ptx", Quellpfad & "\Textures\Kennzeichen.ptx")
+                My.Computer.FileSystem.WriteAllBytes(Quellpfad & "\Textures\Kennzeichen.ptx", Design, False)
                 MsgBox("Design wurde geändert", vbInformation)
 
             ElseIf ListBox1.Text = "FBI Hawaii" Then
 
+                Dim Design As Byte() = My.Computer.FileSystem.ReadAllBytes(Quellpfad & "\Kennzeichen\FBIhawaii.ptx")
                 My.Computer.FileSystem.DeleteFile(Quellpfad & "\Textures\Kennzeichen.ptx")
-                My.Computer.FileSystem.CopyFile(Quellpfad & "\Kennzeichen\FBIhawaii.ptx", Quellpfad & "\Textures\Kennzeichen.ptx")
+                My.Computer.FileSystem.WriteAllBytes(Quellpfad & "\Textures\Kennzeichen.ptx", Design, False)
                 MsgBox("Design wurde geändert", vbInformation)
 
             End If

@@ -82,4 +82,12 @@ Public Class Form1Tests
         Assert.Equal(1, Save())
         Assert.False(File.Exists(Beside("Textures/Kennzeichen.ptx")))
     End Sub
+
+    <Fact>
+    Public Sub SaveWithoutTheDesignShowsTheErrorAndKeepsTheTexture()
+        Lay("Textures/Kennzeichen.ptx", "old")
+        Find(Of ListBox)("ListBox1").Text = "FBI Weiß"
+        Assert.Equal(1, Save())
+        Assert.Equal("old", File.ReadAllText(Beside("Textures/Kennzeichen.ptx")))
+    End Sub
 End Class
