@@ -65,9 +65,8 @@ Public Class Form1
 
         Catch
 
-            ' Any exception from the delete or copy ends here. Chr(13) & Chr(10) is a line break,
-            ' so the pair twice gives a blank line.
-            MsgBox("Es ist ein Fehler aufgetreten." & Chr(13) & Chr(10) & Chr(13) & Chr(10) & "Bitte überprüfe ob sich alle Dateien an ihrem Platz befinden und/oder installiere das Add-on neu." & Chr(13) & Chr(10) & "Wende dich an PlateMaker per PM auf www.addon-forum.example", vbExclamation)
+            ' Any exception from the read, delete or write ends here.
+            MsgBox("Es ist ein Fehler aufgetreten." & vbCrLf & vbCrLf & "Bitte überprüfe ob sich alle Dateien an ihrem Platz befinden und/oder installiere das Add-on neu." & vbCrLf & "Wende dich an PlateMaker per PM auf www.addon-forum.example", vbExclamation)
 
         End Try
 
